@@ -43,6 +43,16 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString), _
+         Global.System.Configuration.DefaultSettingValueAttribute("Host=localhost;Database=AdventureWorks;Username=adventureworks;Password=adventureworks")> _
+        Public ReadOnly Property AdventureWorksConnectionString() As String
+            Get
+                Return CType(Me("AdventureWorksConnectionString"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
