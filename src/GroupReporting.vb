@@ -17,13 +17,11 @@ Public Class GroupReporting
         grpTerritory.GroupHeader = New Telerik.Reporting.GroupHeaderSection()
         grpTerritory.GroupHeader.Height = New Telerik.Reporting.Drawing.Unit(0.3, Telerik.Reporting.Drawing.UnitType.Inch)
         grpTerritory.GroupHeader.Style.BackgroundColor = System.Drawing.Color.LightSteelBlue
-        ' VB names ignore case, so this local hides the designer field TextBox2 in this
-        ' constructor; use Me.TextBox2 for the detail-row box.
-        Dim textbox2 As New Telerik.Reporting.TextBox()
-        textbox2.Value = "=Territory"
-        textbox2.Size = New Telerik.Reporting.Drawing.SizeU(New Telerik.Reporting.Drawing.Unit(1.0, Telerik.Reporting.Drawing.UnitType.Inch), New Telerik.Reporting.Drawing.Unit(0.25, Telerik.Reporting.Drawing.UnitType.Inch))
+        Dim txtTerritory As New Telerik.Reporting.TextBox()
+        txtTerritory.Value = "=Territory"
+        txtTerritory.Size = New Telerik.Reporting.Drawing.SizeU(New Telerik.Reporting.Drawing.Unit(1.0, Telerik.Reporting.Drawing.UnitType.Inch), New Telerik.Reporting.Drawing.Unit(0.25, Telerik.Reporting.Drawing.UnitType.Inch))
         grpTerritory.GroupHeader.KeepTogether = True
-        grpTerritory.GroupHeader.Items.Add(textbox2)
+        grpTerritory.GroupHeader.Items.Add(txtTerritory)
 
         '
         ' Set up group footer
@@ -34,27 +32,27 @@ Public Class GroupReporting
         '
         'Define TextBox for the Group Footer Section
         '
-        Dim textbox4 As New Telerik.Reporting.TextBox()
+        Dim txtTotalLabel As New Telerik.Reporting.TextBox()
         ' Doubled quotes are VB escapes; the label renders as "Total sales for " plus the
         ' territory name and " :".
-        textbox4.Value = "=""Total sales for "" + Fields.Territory + "" :"""
-        textbox4.Dock = System.Windows.Forms.DockStyle.Fill
-        textbox4.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
-        textbox4.Style.Font.Bold = True
+        txtTotalLabel.Value = "=""Total sales for "" + Fields.Territory + "" :"""
+        txtTotalLabel.Dock = System.Windows.Forms.DockStyle.Fill
+        txtTotalLabel.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        txtTotalLabel.Style.Font.Bold = True
 
-        grpTerritory.GroupFooter.Items.Add(textbox4)
+        grpTerritory.GroupFooter.Items.Add(txtTotalLabel)
 
         'Define the aggregated field for the Group Footer Section
         '
-        Dim textbox3 As New Telerik.Reporting.TextBox()
+        Dim txtTotal As New Telerik.Reporting.TextBox()
         ' In the group footer the sum covers only the current territory's rows; C2 shows 1234.5 as
         ' $1,234.50 under en-US.
-        textbox3.Value = "=Sum(Fields.Total)"
-        textbox3.Dock = System.Windows.Forms.DockStyle.Fill
-        textbox3.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
-        textbox3.Format = "{0:C2}"
-        textbox3.Style.Font.Bold = True
-        grpTerritory.GroupFooter.Items.Add(textbox3)
+        txtTotal.Value = "=Sum(Fields.Total)"
+        txtTotal.Dock = System.Windows.Forms.DockStyle.Fill
+        txtTotal.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
+        txtTotal.Format = "{0:C2}"
+        txtTotal.Style.Font.Bold = True
+        grpTerritory.GroupFooter.Items.Add(txtTotal)
 
         'Add the Group objects to the Report.Groups collection
         '
